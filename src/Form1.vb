@@ -7,7 +7,7 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ''読み込み
-        Dim str As Object = Me.TextBox2.Text
+        Dim str As String = Me.TextBox2.Text
         ' Code page 51932 is EUC-JP; changing it changes every hash of non-ASCII text.
         Dim bytes As Byte() = System.Text.Encoding.GetEncoding(51932).GetBytes(str)
         Dim pass As Byte() = Nothing
